@@ -1,0 +1,10 @@
+CREATE TABLE IF NOT EXISTS dv (ma TEXT, ten TEXT);
+CREATE TABLE IF NOT EXISTS dstrai (ma TEXT, ten TEXT);
+CREATE TABLE IF NOT EXISTS thongtin (coquan TEXT, tendonvi TEXT, diadanh TEXT, tgthongke TEXT, lapbieu TEXT, lanhdao TEXT, tlapbieu TEXT, tlanhdao TEXT);
+CREATE TABLE IF NOT EXISTS quitac07p1 (stt INTEGER, bieuthuc TEXT, thongbao TEXT);
+CREATE TABLE IF NOT EXISTS quitac07p2 (stt INTEGER, bieuthuc TEXT, thongbao TEXT);
+CREATE TABLE IF NOT EXISTS nen07 (stt INTEGER, sl NUMERIC DEFAULT 0);
+CREATE TABLE IF NOT EXISTS nen07trai (stt INTEGER, sl NUMERIC DEFAULT 0);
+INSERT INTO dv (ma, ten) VALUES ('50', 'Phòng 1 - VKSND tỉnh'), ('51', 'Phòng 2 - VKSND tỉnh'), ('01', 'VKSND thành phố'), ('02', 'VKSND huyện Đông');
+INSERT INTO dstrai (ma, ten) VALUES ('T1', 'Trại giam số 1'), ('T2', 'Trại giam số 2');
+INSERT INTO thongtin VALUES ('VKSND', 'tỉnh', 'Thành phố', 'Năm 2019', 'Người lập biểu', 'Viện trưởng', 'Nguyễn Văn A', 'Trần Văn B');
