@@ -22,11 +22,15 @@ Partial Public Class fnhap1
     Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
     Friend WithEvents Label160 As System.Windows.Forms.Label
 
-    Private ds As DataSet
+    Private ds As New DataSet
     Private CurrentRow As Integer
-    Private con As OleDbConnection
+    Private con As New OleDbConnection
 
-    Private Sub nhap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub nhap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim da As New OleDbDataAdapter
         ' The first two letters of the table name pick the form title.
         If Mid(_bang, 1, 2) = "hd" Then Me.Text = "Thống kê cấp huyện"
@@ -121,7 +125,7 @@ Partial Public Class fnhap1
         ShowData(CurrentRow)
     End Sub
 
-    Private Sub nhap_down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub nhap_down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyData = Keys.Enter Or e.KeyData = Keys.Down Or e.KeyData = Keys.Up Then
             ' SuppressKeyPress stops the key from reaching the control, so Enter and Down move to
             ' the next field and Up to the previous one.

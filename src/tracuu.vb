@@ -1,0 +1,32 @@
+Imports System.Data.OleDb
+
+Public Class tracuu
+
+    Private Sub tracuu_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim con As New OleDbConnection
+        Dim da As OleDbDataAdapter
+        Dim dt As New DataTable
+        con.ConnectionString = _fchung
+        ' The same filter as the caller: tables whose name starts with "t" take codes of 50 or more.
+        If Mid(_bang, 1, 1) = "t" Then
+            da = New OleDbDataAdapter("select ma, ten from dv where val(dv.ma)>=50 order by ma", con)
+        Else
+            da = New OleDbDataAdapter("select ma, ten from dv where val(dv.ma)<50 order by ma", con)
+        End If
+        da.Fill(dt)
+        da.Dispose()
+        dluoi.DataSource = dt
+    End Sub
+
+    Private Sub bchon_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bchon.Click, dluoi.CellDoubleClick
+        If dluoi.CurrentRow IsNot Nothing Then
+            _xgiatri = dluoi.CurrentRow.Cells("ma").Value.ToString
+            _xten = dluoi.CurrentRow.Cells("ten").Value.ToString
+        End If
+        Me.Close()
+    End Sub
+
+    Private Sub bthoat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bthoat.Click
+        Me.Close()
+    End Sub
+End Class
