@@ -31,6 +31,22 @@ Module Module1
         Return dt.Rows(0).Item("ten").ToString
     End Function
 
+    ' The rows that sql (with a column "ten") reads from data.mdb, with ten set to each unit's name
+    ' in bangten of chung.mdb.
+    Public Function dsdonvi(ByVal sql As String, ByVal bangten As String) As DataTable
+        Dim con As New OleDbConnection
+        Dim da As OleDbDataAdapter
+        Dim dt As New DataTable
+        con.ConnectionString = _fdata
+        da = New OleDbDataAdapter(sql, con)
+        da.Fill(dt)
+        da.Dispose()
+        For Each r As DataRow In dt.Rows
+            r("ten") = htracuu(r("dv").ToString, _fchung, bangten, "1=1")
+        Next
+        Return dt
+    End Function
+
     ' Sums of d{tu}..d{den} over all rows of bang into "nen" & _bieu.
     Public Sub tbaocao(ByVal bang As String, ByVal tu As Integer, ByVal den As Integer)
         tonghop(bang, tu, den, "nen" & _bieu, "")
