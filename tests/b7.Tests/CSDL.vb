@@ -2,13 +2,14 @@ Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Databases made from the schema files in a new temp folder, with the globals pointed at them.
+' Databases made from the schema files, and the report file, in a new temp folder, with the globals pointed at them.
 Public Class CSDL
     Public Shared Sub Tao()
         _thumuc = Path.Combine(Path.GetTempPath(), "b7test" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(_thumuc & "/b07")
         Chay(_thumuc & "/chung.mdb", File.ReadAllText(Goc() & "/src/chung.sql"))
         Chay(_thumuc & "/b07/data.mdb", File.ReadAllText(Goc() & "/src/b07/data.sql"))
+        File.Copy(Goc() & "/src/b07/bcchuan.rdlc", _thumuc & "/b07/bcchuan.rdlc")
         _fchung = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _thumuc & "\chung.mdb"
         _fdata = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _thumuc & "\b" & _bieu & "\data.mdb"
     End Sub
