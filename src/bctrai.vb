@@ -30,50 +30,53 @@ Public Class bctrai
         Dim dt As New DataTable
 
         da = New OleDbDataAdapter("select * from nen07trai", cnn)
-        da.Fill(dt)
-        ' Reset clears the previous run's report and parameters, so a repeated click starts from a
-        ' blank viewer.
-        ReportViewer1.Reset()
-        ReportViewer1.ProcessingMode = Global.Microsoft.Reporting.WinForms.ProcessingMode.Local
-        ReportViewer1.LocalReport.DataSources.Clear()
-        Dim rdatasource As New Microsoft.Reporting.WinForms.ReportDataSource
-        ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", dt))
-        ReportViewer1.LocalReport.DataSources.Add(rdatasource)
-        ' With _thumuc "C:\app" and _bieu "07", this gives "C:\app\b07\bcchuan.rdlc".
-        ReportViewer1.LocalReport.ReportPath = _thumuc & "\b" & _bieu & "\bcchuan.rdlc"
-        Dim listInfor As New List(Of ReportParameter)
-        Dim para1 As ReportParameter = Nothing
-        para1 = New ReportParameter("tieude", "THỐNG KÊ VIỆC THI HÀNH ÁN TẠI TRẠI GIAM")
-        listInfor.Add(para1)
-        para1 = New ReportParameter("coquan", _xcoquan & " " & _xtendonvi)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("thoigian", _tgthongke)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("bieuso", "Biểu số " & _bieu & "/2019")
-        listInfor.Add(para1)
-        para1 = New ReportParameter("nguoilap", _lapbieu2)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("lanhdao", _lanhdao2)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("tnguoilap", _tlapbieu2)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("tlanhdao", _tlanhdao2)
-        listInfor.Add(para1)
-        para1 = New ReportParameter("ngayky", tngaybc.Text)
-        listInfor.Add(para1)
-        Dim capbc As String = ""
-        ' Empty when no prison has been picked.
-        capbc = ctrai.Text
-        para1 = New ReportParameter("capbaocao", capbc)
-        listInfor.Add(para1)
-        ' Parameters come after ReportPath because they must match names declared in that report.
-        ReportViewer1.LocalReport.SetParameters(listInfor)
-        ReportViewer1.RefreshReport()
-        ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
-        da.Dispose()
-        dt.Dispose()
-        cmd.Dispose()
-        cnn.Close()
+        Try
+            da.Fill(dt)
+            ' Reset clears the previous run's report and parameters, so a repeated click starts from a
+            ' blank viewer.
+            ReportViewer1.Reset()
+            ReportViewer1.ProcessingMode = Global.Microsoft.Reporting.WinForms.ProcessingMode.Local
+            ReportViewer1.LocalReport.DataSources.Clear()
+            Dim rdatasource As New Microsoft.Reporting.WinForms.ReportDataSource
+            ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", dt))
+            ReportViewer1.LocalReport.DataSources.Add(rdatasource)
+            ' With _thumuc "C:\app" and _bieu "07", this gives "C:\app\b07\bcchuan.rdlc".
+            ReportViewer1.LocalReport.ReportPath = _thumuc & "\b" & _bieu & "\bcchuan.rdlc"
+            Dim listInfor As New List(Of ReportParameter)
+            Dim para1 As ReportParameter = Nothing
+            para1 = New ReportParameter("tieude", "THỐNG KÊ VIỆC THI HÀNH ÁN TẠI TRẠI GIAM")
+            listInfor.Add(para1)
+            para1 = New ReportParameter("coquan", _xcoquan & " " & _xtendonvi)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("thoigian", _tgthongke)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("bieuso", "Biểu số " & _bieu & "/2019")
+            listInfor.Add(para1)
+            para1 = New ReportParameter("nguoilap", _lapbieu2)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("lanhdao", _lanhdao2)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("tnguoilap", _tlapbieu2)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("tlanhdao", _tlanhdao2)
+            listInfor.Add(para1)
+            para1 = New ReportParameter("ngayky", tngaybc.Text)
+            listInfor.Add(para1)
+            Dim capbc As String = ""
+            ' Empty when no prison has been picked.
+            capbc = ctrai.Text
+            para1 = New ReportParameter("capbaocao", capbc)
+            listInfor.Add(para1)
+            ' Parameters come after ReportPath because they must match names declared in that report.
+            ReportViewer1.LocalReport.SetParameters(listInfor)
+            ReportViewer1.RefreshReport()
+            ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
+        Finally
+            da.Dispose()
+            dt.Dispose()
+            cmd.Dispose()
+            cnn.Close()
+        End Try
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

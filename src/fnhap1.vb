@@ -171,25 +171,29 @@ Partial Public Class fnhap1
                 Next
                 sqll = sqll & ")"
                 con.Open()
-                com = New OleDbCommand(sqll, con)
-                com.Parameters.AddWithValue("@dv", dv.Text)
-                ' OLE DB binds parameters by position, not by name, so the AddWithValue calls must
-                ' follow the order of the ? marks: dv first, then d1 to dN, then id last in an
-                ' update.
-                For j = 1 To _struongp1
-                    com.Parameters.AddWithValue("@d" & j.ToString, Me.Controls("textbox" & j.ToString).Text)
-                Next
-                com.ExecuteNonQuery()
-                com.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
-                ' The table is reloaded after the insert and the form shows its last row.
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                Try
+                    com = New OleDbCommand(sqll, con)
+                    com.Parameters.AddWithValue("@dv", dv.Text)
+                    ' OLE DB binds parameters by position, not by name, so the AddWithValue calls must
+                    ' follow the order of the ? marks: dv first, then d1 to dN, then id last in an
+                    ' update.
+                    For j = 1 To _struongp1
+                        com.Parameters.AddWithValue("@d" & j.ToString, Me.Controls("textbox" & j.ToString).Text)
+                    Next
+                    com.ExecuteNonQuery()
+                    com.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
+                ' The table is reloaded after the insert and its last row becomes the current row.
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else
                 ' The update is split into two statements on the same id. The first always writes
                 ' d1 to d120, so this branch needs textboxes and columns up to at least 120. The
@@ -201,34 +205,37 @@ Partial Public Class fnhap1
                 Next
                 sqll = sqll & " where id=?"
                 con.Open()
-                com = New OleDbCommand(sqll, con)
-                com.Parameters.AddWithValue("@dv", dv.Text)
-                For i = 1 To 120
-                    com.Parameters.AddWithValue("@d" & i.ToString, Me.Controls("textbox" & i.ToString).Text)
-                Next
-                com.Parameters.AddWithValue("@id", Tid.Text)
-                com.ExecuteNonQuery()
-                sqll = "update " & _bang & " set d121=?"
-                For i = 122 To _struongp1
-                    If Me.Controls("textbox" & i.ToString).Text = Nothing Then Me.Controls("textbox" & i.ToString).Text = "0"
-                    sqll = sqll & ",d" & i.ToString & "=?"
-                Next
-                sqll = sqll & " where id=?"
-                com = New OleDbCommand(sqll, con)
-                If TextBox121.Text = Nothing Then com.Parameters.AddWithValue("@d121", "0") Else com.Parameters.AddWithValue("@d121", TextBox121.Text)
-                For i = 122 To _struongp1
-                    com.Parameters.AddWithValue("@d" & i.ToString, Me.Controls("textbox" & i.ToString).Text)
-                Next
-                com.Parameters.AddWithValue("@id", Tid.Text)
-                com.ExecuteNonQuery()
-                com.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
+                Try
+                    com = New OleDbCommand(sqll, con)
+                    com.Parameters.AddWithValue("@dv", dv.Text)
+                    For i = 1 To 120
+                        com.Parameters.AddWithValue("@d" & i.ToString, Me.Controls("textbox" & i.ToString).Text)
+                    Next
+                    com.Parameters.AddWithValue("@id", Tid.Text)
+                    com.ExecuteNonQuery()
+                    sqll = "update " & _bang & " set d121=?"
+                    For i = 122 To _struongp1
+                        If Me.Controls("textbox" & i.ToString).Text = Nothing Then Me.Controls("textbox" & i.ToString).Text = "0"
+                        sqll = sqll & ",d" & i.ToString & "=?"
+                    Next
+                    sqll = sqll & " where id=?"
+                    com = New OleDbCommand(sqll, con)
+                    If TextBox121.Text = Nothing Then com.Parameters.AddWithValue("@d121", "0") Else com.Parameters.AddWithValue("@d121", TextBox121.Text)
+                    For i = 122 To _struongp1
+                        com.Parameters.AddWithValue("@d" & i.ToString, Me.Controls("textbox" & i.ToString).Text)
+                    Next
+                    com.Parameters.AddWithValue("@id", Tid.Text)
+                    com.ExecuteNonQuery()
+                    com.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 ShowData(CurrentRow)
             End If
         End If
@@ -264,10 +271,10 @@ Partial Public Class fnhap1
                 e.Cancel = True
             End If
             ' A duplicate code only gives a warning and does not cancel. The stored value is
-            ' right-trimmed before the exact comparison.
+            ' right-trimmed before the exact comparison, and the record's own row is skipped.
             slg = ds.Tables(_bang).Rows.Count
             For i = 0 To slg - 1
-                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text Then
+                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text And ds.Tables(_bang).Rows(i).Item("id").ToString <> Tid.Text Then
                     MsgBox("Đơn vị này đã nhập rồi!")
                 End If
             Next
@@ -286,8 +293,9 @@ Partial Public Class fnhap1
     End Sub
 
     Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
-        ' The grid is bound to the same DataTable, so its row index is used as the row position.
-        CurrentRow = dluoi.CurrentRow.Index
+        ' The grid is bound to the same DataTable but may be sorted, so the position is that of
+        ' the chosen grid row's DataRow in the table.
+        CurrentRow = ds.Tables(_bang).Rows.IndexOf(CType(dluoi.CurrentRow.DataBoundItem, DataRowView).Row)
         ShowData(CurrentRow)
         thung.Visible = False
     End Sub
@@ -325,7 +333,8 @@ Partial Public Class fnhap1
             da.Dispose()
             con.Close()
             ' After a delete the form goes back to the first row.
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
         End If
     End Sub
 
@@ -339,7 +348,8 @@ Partial Public Class fnhap1
             ' The first matching code wins. If the input box is cancelled it returns an empty
             ' string.
             If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = str Then
-                ShowData(i)
+                CurrentRow = i
+                ShowData(CurrentRow)
                 tim = True
                 Exit For
             End If

@@ -147,23 +147,27 @@ Partial Public Class fnhap2
                 sqll = sqll & " where id=?"
             End If
             con.Open()
-            com = New OleDbCommand(sqll, con)
-            com.Parameters.AddWithValue("@dv", dv.Text)
-            For i = 1 To _struongp2 - _struongp1
-                com.Parameters.AddWithValue("@d" & (i + _struongp1).ToString, Me.Controls("textbox" & i.ToString).Text)
-            Next
-            If Tid.Text <> Nothing Then com.Parameters.AddWithValue("@id", Tid.Text)
-            com.ExecuteNonQuery()
-            com.Dispose()
-            ds.Dispose()
-            da.Dispose()
-            ds.Clear()
-            da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
-            da.Fill(ds, _bang)
-            da.Dispose()
-            con.Close()
-            ' A new row is shown as the last row of the reloaded table.
-            If Tid.Text = Nothing Then ShowData(ds.Tables(_bang).Rows.Count - 1) Else ShowData(CurrentRow)
+            Try
+                com = New OleDbCommand(sqll, con)
+                com.Parameters.AddWithValue("@dv", dv.Text)
+                For i = 1 To _struongp2 - _struongp1
+                    com.Parameters.AddWithValue("@d" & (i + _struongp1).ToString, Me.Controls("textbox" & i.ToString).Text)
+                Next
+                If Tid.Text <> Nothing Then com.Parameters.AddWithValue("@id", Tid.Text)
+                com.ExecuteNonQuery()
+                com.Dispose()
+                ds.Dispose()
+                da.Dispose()
+                ds.Clear()
+                da = New OleDbDataAdapter("SELECT * FROM " & _bang, con)
+                da.Fill(ds, _bang)
+                da.Dispose()
+            Finally
+                con.Close()
+            End Try
+            ' A new row is shown, and becomes the current row, as the last row of the reloaded table.
+            If Tid.Text = Nothing Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+            ShowData(CurrentRow)
         End If
     End Sub
 
@@ -193,7 +197,7 @@ Partial Public Class fnhap2
             End If
             slg = ds.Tables(_bang).Rows.Count
             For i = 0 To slg - 1
-                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text Then
+                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text And ds.Tables(_bang).Rows(i).Item("id").ToString <> Tid.Text Then
                     MsgBox("Đơn vị này đã nhập rồi!")
                 End If
             Next
@@ -211,7 +215,7 @@ Partial Public Class fnhap2
     End Sub
 
     Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
-        CurrentRow = dluoi.CurrentRow.Index
+        CurrentRow = ds.Tables(_bang).Rows.IndexOf(CType(dluoi.CurrentRow.DataBoundItem, DataRowView).Row)
         ShowData(CurrentRow)
         thung.Visible = False
     End Sub
@@ -247,7 +251,8 @@ Partial Public Class fnhap2
             da.Fill(ds, _bang)
             da.Dispose()
             con.Close()
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
         End If
     End Sub
 
@@ -259,7 +264,8 @@ Partial Public Class fnhap2
         Dim tim As Boolean = False
         For i = 0 To slg - 1
             If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = str Then
-                ShowData(i)
+                CurrentRow = i
+                ShowData(CurrentRow)
                 tim = True
                 Exit For
             End If

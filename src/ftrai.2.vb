@@ -197,21 +197,25 @@ Partial Public Class ftrai
                 Next k1
                 ssql = ssql + ")"
                 con.Open()
-                cm.CommandText = ssql
-                cm.Connection = con
-                cm.ExecuteNonQuery()
-                cm.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ' The DataSet is cleared before Fill so that the reloaded rows replace the old
-                ' ones rather than being added to them.
-                ds.Clear()
-                da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
-                ' Shows the last row of the reloaded table.
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                Try
+                    cm.CommandText = ssql
+                    cm.Connection = con
+                    cm.ExecuteNonQuery()
+                    cm.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ' The DataSet is cleared before Fill so that the reloaded rows replace the old
+                    ' ones rather than being added to them.
+                    ds.Clear()
+                    da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
+                ' Shows the last row of the reloaded table, which becomes the current row.
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else 'Cap nhat
                 cm.Parameters.AddWithValue("@dv", dv.Text)
                 ssql = "update " & _bang & " set dv=?"
@@ -234,17 +238,20 @@ Partial Public Class ftrai
                 ssql = ssql + " where id=?"
                 cm.Parameters.AddWithValue("@id", Tid.Text)
                 con.Open()
-                cm.CommandText = ssql
-                cm.Connection = con
-                cm.ExecuteNonQuery()
-                cm.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
+                Try
+                    cm.CommandText = ssql
+                    cm.Connection = con
+                    cm.ExecuteNonQuery()
+                    cm.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 ShowData(CurrentRow)
             End If
         End If
@@ -272,9 +279,9 @@ Partial Public Class ftrai
             End If
             j = ds.Tables(_bang).Rows.Count
             For i = 0 To j - 1
-                ' Stored codes are right-trimmed before comparison. A duplicate only triggers a
-                ' warning and does not block the entry.
-                If RTrim(ds.Tables(_bang).Rows(i)("dv").ToString()) = dv.Text Then
+                ' Stored codes are right-trimmed before comparison, and the record's own row is
+                ' skipped. A duplicate only triggers a warning and does not block the entry.
+                If RTrim(ds.Tables(_bang).Rows(i)("dv").ToString()) = dv.Text And ds.Tables(_bang).Rows(i)("id").ToString() <> Tid.Text Then
                     MsgBox("Đơn vị này đã nhập rồi!")
                 End If
             Next i
@@ -293,8 +300,9 @@ Partial Public Class ftrai
     End Sub
 
     Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
-        ' The selected grid row index becomes the form's current row.
-        CurrentRow = dluoi.CurrentRow.Index
+        ' The selected grid row's DataRow, found in the table since the grid may be sorted,
+        ' becomes the form's current row.
+        CurrentRow = ds.Tables(_bang).Rows.IndexOf(CType(dluoi.CurrentRow.DataBoundItem, DataRowView).Row)
         ShowData(CurrentRow)
         thung.Visible = False
     End Sub
@@ -340,7 +348,8 @@ Partial Public Class ftrai
             con.Close()
             ' After a delete, the form shows the first remaining row, or blank fields if none are
             ' left.
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
         End If
 
     End Sub
@@ -355,7 +364,8 @@ Partial Public Class ftrai
         For i = 0 To ds1 - 1
             ' Stops at the first row whose trimmed code exactly equals the entered code.
             If RTrim(ds.Tables(_bang).Rows(i)("dv").ToString()) = dvs Then
-                ShowData(i)
+                CurrentRow = i
+                ShowData(CurrentRow)
                 flag = True
                 Exit For
             End If

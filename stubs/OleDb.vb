@@ -15,6 +15,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
+            ' As in OLE DB, a connection that is already open cannot be opened again.
+            If Sqlite IsNot Nothing Then Throw New InvalidOperationException("The connection was not closed.")
             Dim tep As String = ""
             For Each phan As String In ConnectionString.Split(";"c)
                 If phan.Trim.StartsWith("Data Source=", StringComparison.OrdinalIgnoreCase) Then tep = phan.Trim.Substring(12)
