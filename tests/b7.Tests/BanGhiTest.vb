@@ -34,7 +34,7 @@ Public Class BanGhiTest
         Bam(f, "Bghi")
         Assert.Equal("D", dv.Text)
 
-        HopThoai.Nhap("B", Sub() Bam(f, "Btim"))
+        HopThoai.Dong(Sub() Bam(f, "Btim"), "B")
         Bam(f, "Bghi")
         Assert.Equal("B", dv.Text)
 
