@@ -22,12 +22,12 @@ Partial Public Class ftrai
             ' with _trai1=1, _trai2=5 and _trai3=10, column d10 maps to textbox6. Load, ShowData,
             ' Bghi_Click and Bthem_Click must all use this same formula.
             ci = i - _trai3 + _trai2 - _trai1 + 2
-            Me.Controls("label" & (ci).ToString()).Text = "D" & i
-            Me.Controls("textbox" & (ci).ToString()).Text = ""
+            Me.Controls("label" & ci.ToString()).Text = "D" & i
+            Me.Controls("textbox" & ci.ToString()).Text = ""
         Next i
 
         For Each cntrl In Me.Controls
-            If TypeOf (cntrl) Is TextBox Then
+            If TypeOf cntrl Is TextBox Then
                 If Mid(cntrl.Name, 1, 7) = "TextBox" Then
                     AddHandler cntrl.KeyPress, AddressOf txt_KeyPress
                 End If
@@ -35,7 +35,7 @@ Partial Public Class ftrai
         Next cntrl
 
         For Each cntrl1 In Me.Controls
-            If TypeOf (cntrl1) Is TextBox Then
+            If TypeOf cntrl1 Is TextBox Then
                 If Mid(cntrl1.Name, 1, 7) = "TextBox" Then
                     AddHandler cntrl1.KeyPress, AddressOf txt_KeyPress
                 End If
@@ -45,7 +45,7 @@ Partial Public Class ftrai
         con.ConnectionString = _fdata
         CurrentRow = 0
         con.Open()
-        da = New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+        da = New OleDbDataAdapter("SELECT * FROM " + _bang, con)
         ' The "dv" and "id" columns and every d column in both ranges must exist in _bang, or
         ' ShowData fails on its first row.
         da.Fill(ds, _bang)
@@ -63,14 +63,14 @@ Partial Public Class ftrai
         Dim i, j As Integer
         If ds.Tables(_bang).Rows.Count > 0 Then
             Try
-                dv.Text = (ds.Tables(_bang).Rows(vitri)("dv")).ToString
-                Tid.Text = (ds.Tables(_bang).Rows(vitri)("id")).ToString
+                dv.Text = ds.Tables(_bang).Rows(vitri)("dv").ToString
+                Tid.Text = ds.Tables(_bang).Rows(vitri)("id").ToString
                 For i = _trai1 To _trai2
-                    Me.Controls("textbox" & (i - _trai1 + 1).ToString()).Text = (ds.Tables(_bang).Rows(vitri)("d" & i.ToString())).ToString
+                    Me.Controls("textbox" & (i - _trai1 + 1).ToString()).Text = ds.Tables(_bang).Rows(vitri)("d" & i.ToString()).ToString
                 Next i
                 For i = _trai3 To _trai4
                     j = i - _trai3 + _trai2 - _trai1 + 2
-                    Me.Controls("textbox" & (j).ToString()).Text = (ds.Tables(_bang).Rows(vitri)("d" & i.ToString())).ToString
+                    Me.Controls("textbox" & j.ToString()).Text = ds.Tables(_bang).Rows(vitri)("d" & i.ToString()).ToString
                 Next i
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -83,7 +83,7 @@ Partial Public Class ftrai
             Next i
             For i = _trai3 To _trai4
                 j = i - _trai3 + _trai2 - _trai1 + 2
-                Me.Controls("textbox" & (j).ToString()).Text = Nothing
+                Me.Controls("textbox" & j.ToString()).Text = Nothing
             Next i
         End If
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class ftrai
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Only digits and backspace can be typed. Minus signs and decimal points are rejected, so
         ' typed values are unsigned whole numbers.
-        If e.KeyChar <> ChrW(Keys.Back) Then
+        If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else
                 e.Handled = True
@@ -189,11 +189,11 @@ Partial Public Class ftrai
                 Next k1
                 For k1 = _trai3 To _trai4
                     k2 = k1 - _trai3 + _trai2 - _trai1 + 2
-                    If String.IsNullOrEmpty(Me.Controls("textbox" & (k2).ToString()).Text) Then
-                        Me.Controls("textbox" & (k2).ToString()).Text = "0"
+                    If String.IsNullOrEmpty(Me.Controls("textbox" & k2.ToString()).Text) Then
+                        Me.Controls("textbox" & k2.ToString()).Text = "0"
                     End If
                     ssql = ssql + ",?"
-                    cm.Parameters.AddWithValue("@d" + k1.ToString, Me.Controls("textbox" & (k2).ToString()).Text)
+                    cm.Parameters.AddWithValue("@d" + k1.ToString, Me.Controls("textbox" & k2.ToString()).Text)
                 Next k1
                 ssql = ssql + ")"
                 con.Open()
@@ -207,7 +207,7 @@ Partial Public Class ftrai
                     ' The DataSet is cleared before Fill so that the reloaded rows replace the old
                     ' ones rather than being added to them.
                     ds.Clear()
-                    da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+                    da = New OleDbDataAdapter("SELECT * FROM " + _bang, con)
                     da.Fill(ds, _bang)
                     da.Dispose()
                 Finally
@@ -228,11 +228,11 @@ Partial Public Class ftrai
                 Next i
                 For i = _trai3 To _trai4
                     j = i - _trai3 + _trai2 - _trai1 + 2
-                    If Me.Controls("textbox" & (j).ToString()).Text = Nothing Then
-                        Me.Controls("textbox" & (j).ToString()).Text = "0"
+                    If Me.Controls("textbox" & j.ToString()).Text = Nothing Then
+                        Me.Controls("textbox" & j.ToString()).Text = "0"
                     End If
                     ssql = ssql + ",d" + i.ToString + "=?"
-                    cm.Parameters.AddWithValue("@d" + i.ToString, Me.Controls("textbox" & (j).ToString()).Text)
+                    cm.Parameters.AddWithValue("@d" + i.ToString, Me.Controls("textbox" & j.ToString()).Text)
                 Next i
                 ' id is bound last because its ? comes last in the statement.
                 ssql = ssql + " where id=?"
@@ -246,7 +246,7 @@ Partial Public Class ftrai
                     ds.Dispose()
                     da.Dispose()
                     ds.Clear()
-                    da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+                    da = New OleDbDataAdapter("SELECT * FROM " + _bang, con)
                     da.Fill(ds, _bang)
                     da.Dispose()
                 Finally
@@ -321,7 +321,7 @@ Partial Public Class ftrai
         Next i
         For i = _trai3 To _trai4
             j = i - _trai3 + _trai2 - _trai1 + 2
-            Me.Controls("textbox" & (j).ToString()).Text = Nothing
+            Me.Controls("textbox" & j.ToString()).Text = Nothing
         Next i
         dv.Select()
         Tid.Text = Nothing
@@ -342,7 +342,7 @@ Partial Public Class ftrai
             da.Dispose()
             ds.Clear()
             MsgBox("Một bản ghi đã bị xoá!")
-            da = New OleDb.OleDbDataAdapter("SELECT * FROM " + _bang, con)
+            da = New OleDbDataAdapter("SELECT * FROM " + _bang, con)
             da.Fill(ds, _bang)
             da.Dispose()
             con.Close()
@@ -356,12 +356,12 @@ Partial Public Class ftrai
 
     Private Sub Btim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btim.Click
         Dim dvs As String
-        Dim ds1, i As Integer
+        Dim slg, i As Integer
         Dim flag As Boolean
         dvs = InputBox("Nhập mã đơn vị", "Tìm đơn vị", "")
-        ds1 = ds.Tables(_bang).Rows.Count
+        slg = ds.Tables(_bang).Rows.Count
         flag = False
-        For i = 0 To ds1 - 1
+        For i = 0 To slg - 1
             ' Stops at the first row whose trimmed code exactly equals the entered code.
             If RTrim(ds.Tables(_bang).Rows(i)("dv").ToString()) = dvs Then
                 CurrentRow = i
