@@ -3,14 +3,14 @@ Imports System.Data.OleDb
 
 Public Class bctrai
 
-    Private Sub baocao_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub bctrai_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         tngaybc.Text = _xdiadanh & ", ngày " & Date.Now.ToString("dd/MM/yyyy")
         ctrai.Text = ""
         Ttrai.Text = ""
         ReportViewer1.Reset()
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bthoat.Click
+    Private Sub bthoat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bthoat.Click
         ReportViewer1.Reset()
         Me.Close()
     End Sub
@@ -22,8 +22,7 @@ Public Class bctrai
         tbctrai("traigiam", _trai3, _trai4, Ttrai.Text)
         Chinh.Lthongbao.Text = ""
 
-        Dim cnn As New OleDb.OleDbConnection
-        Dim cmd As New OleDbCommand
+        Dim cnn As New OleDbConnection
         cnn.ConnectionString = _fchung
         cnn.Open()
         Dim da As OleDbDataAdapter
@@ -62,10 +61,8 @@ Public Class bctrai
             listInfor.Add(para1)
             para1 = New ReportParameter("ngayky", tngaybc.Text)
             listInfor.Add(para1)
-            Dim capbc As String = ""
             ' Empty when no prison has been picked.
-            capbc = ctrai.Text
-            para1 = New ReportParameter("capbaocao", capbc)
+            para1 = New ReportParameter("capbaocao", ctrai.Text)
             listInfor.Add(para1)
             ' Parameters come after ReportPath because they must match names declared in that report.
             ReportViewer1.LocalReport.SetParameters(listInfor)
@@ -74,7 +71,6 @@ Public Class bctrai
         Finally
             da.Dispose()
             dt.Dispose()
-            cmd.Dispose()
             cnn.Close()
         End Try
     End Sub
